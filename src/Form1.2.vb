@@ -205,6 +205,10 @@ Partial Public Class Form1
             AggiornaLog(ex)
         End Try
     End Sub
+    ' Appends the time and the error's message to the log file in the program's folder; shows nothing.
+    Sub AggiornaLog(ex As Exception)
+        IO.File.AppendAllText(IO.Path.Combine(Application.StartupPath, "log.txt"), Now.ToString("yyyy-MM-dd HH:mm:ss") & " " & ex.Message & vbCrLf)
+    End Sub
     Sub readDriverAcquisition()
         Dim t = AT.RDW_Command("R0F", 22)
 

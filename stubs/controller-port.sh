@@ -14,6 +14,7 @@ if [ ! -f "$exe" ] || [ -n "$(find "$here/ControllerStandIn" -maxdepth 1 -name '
 fi
 export CONTROLLER_FLASH=${CONTROLLER_FLASH:-$here/flash.txt}
 export CONTROLLER_LEVELS=${CONTROLLER_LEVELS:-$here/levels.txt}
+export CONTROLLER_FW=${CONTROLLER_FW:-105} CONTROLLER_MDC=${CONTROLLER_MDC:-3}
 [ -f "$CONTROLLER_LEVELS" ] || echo '0|0|0|0|0|0|0' > "$CONTROLLER_LEVELS"
 # Mono 6.8's SerialPort.Open sets DTR and RTS, which a pseudo-terminal refuses: in this copy of
 # Mono's config that call answers success on a terminal.
@@ -21,7 +22,7 @@ export MONO_CONFIG=$(mktemp)
 sed '/<dllmap dll="MonoPosixHelper" target=/i <dllmap dll="MonoPosixHelper"><dllentry dll="libc.so.6" name="set_signal" target="isatty"/></dllmap>' \
   /etc/mono/config > "$MONO_CONFIG"
 rm -f /dev/ttyUSB9
-socat PTY,link=/dev/ttyUSB9,raw,echo=0 EXEC:"mono $exe --fw ${CONTROLLER_FW:-105} --mdc ${CONTROLLER_MDC:-3} --flash $CONTROLLER_FLASH --levels $CONTROLLER_LEVELS" &
+socat PTY,link=/dev/ttyUSB9,raw,echo=0 EXEC:"mono $exe --fw $CONTROLLER_FW --mdc $CONTROLLER_MDC --flash $CONTROLLER_FLASH --levels $CONTROLLER_LEVELS" &
 socat_pid=$!
 for _ in $(seq 50); do [ -e /dev/ttyUSB9 ] && break; sleep 0.1; done
 "$@"

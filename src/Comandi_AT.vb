@@ -45,10 +45,10 @@ Public Class Comandi_AT
             Return "KO"
         End Try
         Dim info = RDW_Command("R00")
-        Dim fw = Text.RegularExpressions.Regex.Match(info, "FW=(\d+)")
-        Dim mdc = Text.RegularExpressions.Regex.Match(info, "MDC=(\d+)")
-        If Not fw.Success OrElse Not mdc.Success OrElse CLng(fw.Groups(1).Value) < minSupportedVersion OrElse
-                CLng(fw.Groups(1).Value) > MAXSupportedVersion OrElse CLng(mdc.Groups(1).Value) < minMDCSupportedVersion Then
+        Dim fw = Text.RegularExpressions.Regex.Match(info, "FW=(\d+)").Groups(1).Value
+        Dim mdc = Text.RegularExpressions.Regex.Match(info, "MDC=(\d+)").Groups(1).Value
+        If fw = "" OrElse mdc = "" OrElse CLng(fw) < minSupportedVersion OrElse CLng(fw) > MAXSupportedVersion OrElse
+                CLng(mdc) < minMDCSupportedVersion Then
             DisconnessioneDispositivo()
             Return "KO"
         End If

@@ -152,8 +152,9 @@ Public Class Form1Tests
         Connect()
         form.TabControlIO.SelectedTab = form.TabPage1
         Assert.That(Dialogs(Sub() form.Button3.PerformClick()), [Is].EqualTo({"Data saved!", "Auto setup done."}))
-        Assert.That(Flash()(22), [Is].EqualTo(2))
-        Assert.That(Flash()(32) And 64, [Is].EqualTo(64))
+        Dim registri = Flash()
+        Assert.That(registri(22), [Is].EqualTo(2))
+        Assert.That(registri(32) And 64, [Is].EqualTo(64))
     End Sub
 
     <Test>
@@ -209,7 +210,8 @@ Public Class Form1Tests
             form.TextBoxNodeID.Text = c.Item1
             form.TextBoxNodeLED.Text = c.Item1
             Dialogs(Sub() form.Button2.PerformClick())
-            Assert.That({Flash()(40), Flash()(43)}, [Is].EqualTo({c.Item2, c.Item2}), c.Item1)
+            Dim registri = Flash()
+            Assert.That({registri(40), registri(43)}, [Is].EqualTo({c.Item2, c.Item2}), c.Item1)
         Next
     End Sub
 

@@ -23,6 +23,7 @@ Partial Public Class Form1
             LabelConnected.Text = "Disconnected"
             MsgBox("Error")
             AT.DisconnessioneDispositivo()
+            bConnected = False
 
         Else
             bConnected = True

@@ -23,6 +23,18 @@ Module Controller
         at.DisconnessioneDispositivo()
     End Sub
 
+    ' Runs the action while the stand-in is paused, so that nothing answers, and gives it time to
+    ' answer what queued up once it runs again.
+    Sub WhilePaused(azione As Action)
+        Process.Start("pkill", "-STOP -f ""^mono .*ControllerStandIn.exe""").WaitForExit()
+        Try
+            azione()
+        Finally
+            Process.Start("pkill", "-CONT -f ""^mono .*ControllerStandIn.exe""").WaitForExit()
+            Threading.Thread.Sleep(300)
+        End Try
+    End Sub
+
     ' Runs the action and answers every dialog it opens: a prompt gets the given text, and each
     ' dialog is confirmed. Returns the dialogs' texts in the order they came.
     Function Dialogs(azione As Action, Optional risposta As String = "") As List(Of String)

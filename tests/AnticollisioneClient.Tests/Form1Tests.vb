@@ -43,6 +43,10 @@ Public Class Form1Tests
         Assert.That(form.PanelConf.Enabled)
         Assert.That(form.TextBoxUwbRange1.Text, [Is].EqualTo("3.7"))
         Assert.That(form.ComboBoxCANMode.SelectedIndex, [Is].EqualTo(1))
+        ' A reconnect that finds no controller leaves the settings disabled.
+        WhilePaused(Sub() Assert.That(Dialogs(Sub() form.BtnConnetti.PerformClick()), [Is].EqualTo({"Error"})))
+        Assert.That(form.LabelConnected.Text, [Is].EqualTo("Disconnected"))
+        Assert.That(form.PanelConf.Enabled, [Is].False)
     End Sub
 
     <Test>
@@ -193,14 +197,8 @@ Public Class Form1Tests
         Assert.That(at.RDW_Command("R00"), [Is].Empty)
         at.RicercaCom()
         Assert.That(at.Connessione(), [Is].EqualTo("OK"))
-        Process.Start("pkill", "-STOP -f ""^mono .*ControllerStandIn.exe""").WaitForExit()
-        Try
-            Assert.That(at.RDW_Command("R00", "", "", False, False, "", 300), [Is].Empty)
-        Finally
-            Process.Start("pkill", "-CONT -f ""^mono .*ControllerStandIn.exe""").WaitForExit()
-            Threading.Thread.Sleep(300)
-            at.DisconnessioneDispositivo()
-        End Try
+        WhilePaused(Sub() Assert.That(at.RDW_Command("R00", "", "", False, False, "", 300), [Is].Empty))
+        at.DisconnessioneDispositivo()
     End Sub
 
     <Test>

@@ -18,6 +18,7 @@ Public Class Comandi_AT
 
     'Cerca la porta su cui risponde il Driver
     Public Sub RicercaCom()
+        DisconnessioneDispositivo()
         NomePorta = ""
         For Each nome In IO.Ports.SerialPort.GetPortNames()
             Dim prova = NuovaPorta(nome)

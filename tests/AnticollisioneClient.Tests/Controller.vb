@@ -23,6 +23,13 @@ Module Controller
         at.DisconnessioneDispositivo()
     End Sub
 
+    ' How many handles this test process holds open on the stand-in's port.
+    Function OpenPorts() As Integer
+        Dim find = Process.Start(New ProcessStartInfo("find", "-L /proc/" & Process.GetCurrentProcess().Id & "/fd -samefile /dev/ttyUSB9") With
+                                 {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Return find.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+    End Function
+
     ' Runs the action while the stand-in is paused, so that nothing answers, and gives it time to
     ' answer what queued up once it runs again.
     Sub WhilePaused(azione As Action)

@@ -43,6 +43,9 @@ Public Class Form1Tests
         Assert.That(form.PanelConf.Enabled)
         Assert.That(form.TextBoxUwbRange1.Text, [Is].EqualTo("3.7"))
         Assert.That(form.ComboBoxCANMode.SelectedIndex, [Is].EqualTo(1))
+        ' A reconnect closes the port it had open.
+        Connect()
+        Assert.That(OpenPorts(), [Is].EqualTo(1))
         ' A reconnect that finds no controller leaves the settings disabled.
         WhilePaused(Sub() Assert.That(Dialogs(Sub() form.BtnConnetti.PerformClick()), [Is].EqualTo({"Error"})))
         Assert.That(form.LabelConnected.Text, [Is].EqualTo("Disconnected"))

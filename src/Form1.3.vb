@@ -185,7 +185,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles ButtonAtCommand.Click
+    Private Sub ButtonAtCommand_Click(sender As Object, e As EventArgs) Handles ButtonAtCommand.Click
         sendCustomAT(5000)
     End Sub
 
@@ -196,7 +196,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         CheckBoxAcquireIP1.Checked = False
         CheckBoxAcquireIP2.Checked = True
         CheckBoxAcquireIN1.Checked = False

@@ -96,7 +96,7 @@ Partial Public Class Form1
         Button1.Enabled = False
         Button2.Enabled = False
         Try
-            AT.RDW_Command("W0F", 18, IIf(CheckBox1.Checked, 1, 0)).Equals(1)  'enable
+            AT.RDW_Command("W0F", 18, IIf(CheckBox1.Checked, 1, 0))  'enable
 
 
             writeMatrice()
